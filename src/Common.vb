@@ -114,6 +114,8 @@ Module Common
     Public gPracType As String
     Public gSSPW As String
     Public gparafields As String
+    Public gAppPath As String
+    Public gDocName As String
 #End Region
 
     ''' <summary>

@@ -156,7 +156,7 @@ Public Class HomeDemo
             Dim ds As System.Collections.Generic.Dictionary(Of String, String)
             ds = New Dictionary(Of String, String)
 
-            Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata2-c", "*.rtt")
+            Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-c", "*.rtt")
             Dim c As Integer
             For Each file In foundFiles
                 Dim file1 As String

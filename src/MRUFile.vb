@@ -51,6 +51,7 @@ Public Class MRUFile
             If _list.Item(intCount) = sTextBookName Then DeleteFromList(intCount)
         Next intCount
         _list.Insert(0, sTextBookName)
+        _count = _list.Count
     End Sub
 
     Private Sub DeleteFromList(ByVal itemnum As Integer)  'Name and method below must match, otherwise you get the "name already exists on the class" error

@@ -2,7 +2,7 @@ Public Class symbolpractice
     Private _punjabiInput As InputLanguage
     Private _englishInput As InputLanguage
     Private Sub symbolpractice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        InputLanguage.CurrentInputLanguage = _englishInput
+        LoadEnglishKeyboardLayout()
     End Sub
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Looked up once at load; either field stays Nothing when that language is not installed.
@@ -54,6 +54,6 @@ Public Class symbolpractice
 
     Private Sub RichTextBox1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichTextBox1.GotFocus
         ' Applies the Punjabi layout every time the practice box gains focus.
-        InputLanguage.CurrentInputLanguage = _punjabiInput
+        LoadpunjabiKeyboardLayout()
     End Sub
 End Class
