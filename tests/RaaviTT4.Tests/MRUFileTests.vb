@@ -1,5 +1,3 @@
-Imports RaaviTT4
-
 Public Class MRUFileTests
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' Starts the program as My.MyApplication does and finds the screens it opens.
 ''' </summary>
