@@ -157,7 +157,7 @@ Module Common
             fileName = "Canfor" & folName & ".chk"
             strPath = myFol & "\" & fileName
             myfile = Dir(strPath)
-            If myfile = "" Then Else MkDir(strPath)
+            If myfile = "" Then Directory.CreateDirectory(myFol)
         Else
             ' Any other campus gets its own subfolder, so "North" gives
             ' CanExp\CanforNorth\CanforNorth.chk.
@@ -167,7 +167,7 @@ Module Common
             myfile = Dir(strPath)
             ' The subfolder is only created when the .chk file is not found.
             If myfile = "" Then
-                MkDir(myFol & "\" & folName & "\")
+                Directory.CreateDirectory(myFol & "\" & folName & "\")
             End If
         End If
 

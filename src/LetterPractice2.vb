@@ -88,7 +88,7 @@ Public Class LetterPractice2
                 labelNumber += 1
                 If System.IO.File.Exists(File) Then
                     Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(17, rege.Length - 17))
+                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(Map2, Nothing)
@@ -109,7 +109,7 @@ Public Class LetterPractice2
                 labelNumber += 1
                 If System.IO.File.Exists(File) Then
                     Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(17, rege.Length - 17))
+                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(Map2, Nothing)
@@ -128,7 +128,7 @@ Public Class LetterPractice2
                 labelNumber += 1
                 If System.IO.File.Exists(File) Then
                     Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(17, rege.Length - 17))
+                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(Map2, Nothing)
@@ -142,7 +142,7 @@ Public Class LetterPractice2
                 labelNumber += 1
                 If System.IO.File.Exists(File) Then
                     Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(17, rege.Length - 17))
+                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(Map2, Nothing)

@@ -85,7 +85,7 @@ Public Class LetterPractice3
                 num = num + 1
                 If IO.File.Exists(f) Then
                     myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(17, myVar.Length - 17))
+                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(names, Nothing)
@@ -107,7 +107,7 @@ Public Class LetterPractice3
                 num = num + 1
                 If IO.File.Exists(f) Then
                     myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(17, myVar.Length - 17))
+                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(names, Nothing)
@@ -128,7 +128,7 @@ Public Class LetterPractice3
                 num = num + 1
                 If IO.File.Exists(f) Then
                     myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(17, myVar.Length - 17))
+                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(names, Nothing)
@@ -143,7 +143,7 @@ Public Class LetterPractice3
                 num = num + 1
                 If IO.File.Exists(f) Then
                     myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(17, myVar.Length - 17))
+                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
                 End If
             Next
             ComboBox2.DataSource = New BindingSource(names, Nothing)

@@ -1,8 +1,8 @@
 Public Class PracticeTests
 
     ''' <summary>
-    ''' From login's practice button through the practice's own login and lesson list to a lesson
-    ''' typed in full and submitted.
+    ''' From login's practice button through the practice's own login, the second font and the
+    ''' lesson list it gives to a lesson typed in full and submitted.
     ''' </summary>
     Private Function TypeWholeLesson(Of TEntry As LetterLogin3, TList As Form, TLesson As UserTypingDemo)(ByVal button As Func(Of login, Button)) As TLesson
         button(StartLogin("", "")).PerformClick()
@@ -11,6 +11,7 @@ Public Class PracticeTests
         entry.TextBox2.Text = "3"
         entry.Button1.PerformClick()
         Dim list = Shown(Of TList)()
+        Pick(CType(list.Controls.Find("ComboBox3", True)(0), ComboBox), 1)
         Assert.Equal(2, CType(list.Controls.Find("ComboBox2", True)(0), ComboBox).Items.Count)
         CType(list.Controls.Find("Button2", True)(0), Button).PerformClick()
         Dim lesson = Shown(Of TLesson)()
