@@ -23,11 +23,10 @@ Public Class LetterPractice3
         ComboBox4.SelectedIndex = 0
         userName = val
         AssignrollNo = rollNo
-        Dim names As New Dictionary(Of String, String)
+        Dim lessons As New Dictionary(Of String, String)
         Dim num As Integer
-        Dim allFiles4() As String = Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
-        Dim myVar As String
-        For Each f As String In allFiles4
+        Dim lessonName As String
+        For Each f As String In Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
             num = num + 1
             ' num is already counted, so a file skipped here leaves a gap in the keys, such as
             ' "1", "3".
@@ -35,23 +34,23 @@ Public Class LetterPractice3
                 ' Flattens the path, turns dots into spaces and drops the trailing "rtt". For
                 ' example, ...\servicedata-f\Vowels.rtt becomes "C:Program FilesCommon
                 ' FilesMicrosystemservicedataVowels ".
-                myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
+                lessonName = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
                 ' The flattened folder prefix is 49 characters, so this keeps "Vowels " with its
                 ' trailing space. The Integer key is stored as "1", "2", and so on.
-                names.Add(num, myVar.Substring(49, myVar.Length - 49))
+                lessons.Add(num, lessonName.Substring(49, lessonName.Length - 49))
             End If
         Next
-        ComboBox2.DataSource = New BindingSource(names, Nothing)
+        ComboBox2.DataSource = New BindingSource(lessons, Nothing)
         ComboBox2.DisplayMember = "Value"
         ComboBox2.ValueMember = "Key"
 
-        Dim items As New Dictionary(Of String, String)
+        Dim times As New Dictionary(Of String, String)
         ' Keys are positions and values are the minutes shown, for example "2" maps to "5".
-        items.Add("1", 1)
-        items.Add("2", 5)
-        items.Add("3", 10)
-        items.Add("4", 15)
-        ComboBox1.DataSource = New BindingSource(items, Nothing)
+        times.Add("1", 1)
+        times.Add("2", 5)
+        times.Add("3", 10)
+        times.Add("4", 15)
+        ComboBox1.DataSource = New BindingSource(times, Nothing)
         ComboBox1.DisplayMember = "Value"
         ComboBox1.ValueMember = "Key"
     End Sub
@@ -71,46 +70,44 @@ Public Class LetterPractice3
 
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         If ComboBox4.SelectedItem = "Raavi" Then
-            Dim items As New Dictionary(Of String, String)
-            items.Add(1, "Raavi")
-            ComboBox3.DataSource = New BindingSource(items, Nothing)
+            Dim fonts As New Dictionary(Of String, String)
+            fonts.Add(1, "Raavi")
+            ComboBox3.DataSource = New BindingSource(fonts, Nothing)
             ComboBox3.DisplayMember = "Value"
             ComboBox3.ValueMember = "Key"
 
-            Dim names As New Dictionary(Of String, String)
+            Dim lessons As New Dictionary(Of String, String)
             Dim num As Integer
-            Dim allFiles4() As String = Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
-            Dim myVar As String
-            For Each f As String In allFiles4
+            Dim lessonName As String
+            For Each f As String In Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
                 num = num + 1
                 If IO.File.Exists(f) Then
-                    myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
+                    lessonName = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
+                    lessons.Add(num, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(names, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         ElseIf ComboBox4.SelectedItem = "Punjabi" Then
-            Dim items As New Dictionary(Of String, String)
-            items.Add(1, "Raavi")
-            items.Add(2, "Asses")
-            ComboBox3.DataSource = New BindingSource(items, Nothing)
+            Dim fonts As New Dictionary(Of String, String)
+            fonts.Add(1, "Raavi")
+            fonts.Add(2, "Asses")
+            ComboBox3.DataSource = New BindingSource(fonts, Nothing)
             ComboBox3.DisplayMember = "Value"
             ComboBox3.ValueMember = "Key"
 
-            Dim names As New Dictionary(Of String, String)
+            Dim lessons As New Dictionary(Of String, String)
             Dim num As Integer
-            Dim allFiles4() As String = Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
-            Dim myVar As String
-            For Each f As String In allFiles4
+            Dim lessonName As String
+            For Each f As String In Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
                 num = num + 1
                 If IO.File.Exists(f) Then
-                    myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
+                    lessonName = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
+                    lessons.Add(num, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(names, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         End If
@@ -120,33 +117,31 @@ Public Class LetterPractice3
 
         ' SelectedItem is a KeyValuePair, so .value is resolved late-bound.
         If ComboBox3.SelectedItem.value = "Raavi" Then
-            Dim names As New Dictionary(Of String, String)
+            Dim lessons As New Dictionary(Of String, String)
             Dim num As Integer
-            Dim allFiles4() As String = Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
-            Dim myVar As String
-            For Each f As String In allFiles4
+            Dim lessonName As String
+            For Each f As String In Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
                 num = num + 1
                 If IO.File.Exists(f) Then
-                    myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
+                    lessonName = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
+                    lessons.Add(num, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(names, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         ElseIf ComboBox3.SelectedItem.value = "Asses" Then
-            Dim names As New Dictionary(Of String, String)
+            Dim lessons As New Dictionary(Of String, String)
             Dim num As Integer
-            Dim allFiles4() As String = Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
-            Dim myVar As String
-            For Each f As String In allFiles4
+            Dim lessonName As String
+            For Each f As String In Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-f", "*.rtt")
                 num = num + 1
                 If IO.File.Exists(f) Then
-                    myVar = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
-                    names.Add(num, myVar.Substring(49, myVar.Length - 49))
+                    lessonName = (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Substring(0, (f.Replace("/", "").Replace("\", "").Replace("servicedata-f", "").Replace(".", " ")).Length - 3)
+                    lessons.Add(num, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(names, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         End If
