@@ -20,39 +20,39 @@ Public Class LetterPractice2
         ' rollNo is converted late-bound; a value that isn't numeric throws InvalidCastException
         ' here.
         AssignrollNo = rollNo
-        Dim labelNumber As Integer
-        Dim Map2 As New Dictionary(Of String, String)
+        Dim lessonNumber As Integer
+        Dim lessons As New Dictionary(Of String, String)
         ' GetFiles throws if the folder is missing, and its order is not guaranteed, so lesson
         ' numbers follow whatever order it returns.
         For Each File In IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-e", "*.rtt")
-            labelNumber += 1
+            lessonNumber += 1
             If System.IO.File.Exists(File) Then
                 ' Turns the path into a display name: strip slashes and the "servicedata-e"
                 ' folder, turn dots into spaces, then drop the last three characters. For example
                 ' "C:\Program Files\Common
                 ' Files\Microsystem\servicedata\servicedata-e\Lesson1.rtt" becomes "C:Program
                 ' FilesCommon FilesMicrosystemservicedataLesson1 ", with a trailing space.
-                Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
+                Dim lessonName As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
                 ' The 49 characters skipped are "C:Program FilesCommon
                 ' FilesMicrosystemservicedata", leaving "Lesson1 ". The Integer key is stored as a
                 ' String, and since the counter also advances for skipped files, keys can have
                 ' gaps.
-                Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
+                lessons.Add(lessonNumber, lessonName.Substring(49, lessonName.Length - 49))
             End If
         Next
         ' This binding replaces whatever list ComboBox4's SelectedIndexChanged handler put in
         ' ComboBox2, so it has to stay after the SelectedIndex assignments above.
-        ComboBox2.DataSource = New BindingSource(Map2, Nothing)
+        ComboBox2.DataSource = New BindingSource(lessons, Nothing)
         ComboBox2.DisplayMember = "Value"
         ComboBox2.ValueMember = "Key"
-        Dim Map As New Dictionary(Of String, String)
+        Dim times As New Dictionary(Of String, String)
         ' The list shows 1, 5, 10 and 15 minutes while the keys are "1" to "4"; the Integer values
         ' are stored as strings.
-        Map.Add("1", 1)
-        Map.Add("2", 5)
-        Map.Add("3", 10)
-        Map.Add("4", 15)
-        ComboBox1.DataSource = New BindingSource(Map, Nothing)
+        times.Add("1", 1)
+        times.Add("2", 5)
+        times.Add("3", 10)
+        times.Add("4", 15)
+        ComboBox1.DataSource = New BindingSource(times, Nothing)
         ComboBox1.DisplayMember = "Value"
         ComboBox1.ValueMember = "Key"
     End Sub
@@ -76,43 +76,43 @@ Public Class LetterPractice2
 
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         If ComboBox4.SelectedItem = "Raavi" Then
-            Dim Map3 As New Dictionary(Of String, String)
-            Map3.Add(1, "Raavi")
+            Dim fonts As New Dictionary(Of String, String)
+            fonts.Add(1, "Raavi")
 
-            ComboBox3.DataSource = New BindingSource(Map3, Nothing)
+            ComboBox3.DataSource = New BindingSource(fonts, Nothing)
             ComboBox3.DisplayMember = "Value"
             ComboBox3.ValueMember = "Key"
-            Dim labelNumber As Integer
-            Dim Map2 As New Dictionary(Of String, String)
+            Dim lessonNumber As Integer
+            Dim lessons As New Dictionary(Of String, String)
             For Each File In IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-e", "*.rtt")
-                labelNumber += 1
+                lessonNumber += 1
                 If System.IO.File.Exists(File) Then
-                    Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
+                    Dim lessonName As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
+                    lessons.Add(lessonNumber, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(Map2, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         ElseIf ComboBox4.SelectedItem = "Punjabi" Then
 
-            Dim Map3 As New Dictionary(Of String, String)
-            Map3.Add(1, "Raavi")
-            Map3.Add(2, "Asses")
+            Dim fonts As New Dictionary(Of String, String)
+            fonts.Add(1, "Raavi")
+            fonts.Add(2, "Asses")
 
-            ComboBox3.DataSource = New BindingSource(Map3, Nothing)
+            ComboBox3.DataSource = New BindingSource(fonts, Nothing)
             ComboBox3.DisplayMember = "Value"
             ComboBox3.ValueMember = "Key"
-            Dim labelNumber As Integer
-            Dim Map2 As New Dictionary(Of String, String)
+            Dim lessonNumber As Integer
+            Dim lessons As New Dictionary(Of String, String)
             For Each File In IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-e", "*.rtt")
-                labelNumber += 1
+                lessonNumber += 1
                 If System.IO.File.Exists(File) Then
-                    Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
+                    Dim lessonName As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
+                    lessons.Add(lessonNumber, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(Map2, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         End If
@@ -122,30 +122,30 @@ Public Class LetterPractice2
 
 
         If ComboBox3.SelectedItem.value = "Raavi" Then
-            Dim labelNumber As Integer
-            Dim Map2 As New Dictionary(Of String, String)
+            Dim lessonNumber As Integer
+            Dim lessons As New Dictionary(Of String, String)
             For Each File In IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-e", "*.rtt")
-                labelNumber += 1
+                lessonNumber += 1
                 If System.IO.File.Exists(File) Then
-                    Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
+                    Dim lessonName As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
+                    lessons.Add(lessonNumber, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(Map2, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         ElseIf ComboBox3.SelectedItem.value = "Asses" Then
 
-            Dim labelNumber As Integer
-            Dim Map2 As New Dictionary(Of String, String)
+            Dim lessonNumber As Integer
+            Dim lessons As New Dictionary(Of String, String)
             For Each File In IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-e", "*.rtt")
-                labelNumber += 1
+                lessonNumber += 1
                 If System.IO.File.Exists(File) Then
-                    Dim rege As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
-                    Map2.Add(labelNumber, rege.Substring(49, rege.Length - 49))
+                    Dim lessonName As String = File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Substring(0, (File.Replace("/", "").Replace("\", "").Replace("servicedata-e", "").Replace(".", " ").Length - 3))
+                    lessons.Add(lessonNumber, lessonName.Substring(49, lessonName.Length - 49))
                 End If
             Next
-            ComboBox2.DataSource = New BindingSource(Map2, Nothing)
+            ComboBox2.DataSource = New BindingSource(lessons, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         End If
