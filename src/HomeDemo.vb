@@ -26,38 +26,38 @@ Public Class HomeDemo
         Label1.Text = "Welcome!!!!...." + val
         ' Add any initialization after the InitializeComponent() call.
         Label4.Text = "Make Selection && Click Start"
-        Dim ds As System.Collections.Generic.Dictionary(Of String, String)
-        ds = New Dictionary(Of String, String)
+        Dim passages As System.Collections.Generic.Dictionary(Of String, String)
+        passages = New Dictionary(Of String, String)
         Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-a", "*.rtt")
         Dim c As Integer
         For Each file In foundFiles
-            Dim file1 As String
+            Dim passageName As String
             c = c + 1
             If IO.File.Exists(file) Then
                 ' Worked example: "...\servicedata-a\Para 1.rtt" loses its slashes and folder
                 ' name, dots become spaces, and the last three characters ("rtt") are cut. That
                 ' leaves "C:Program FilesCommon FilesMicrosystemservicedataPara 1 ".
-                file1 = file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Length - 3)
+                passageName = file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Length - 3)
                 ' The first 49 characters are the stripped path prefix up to "servicedata", so
                 ' only "Para 1 " is shown, trailing space kept. The key is c as text, and c rises
                 ' once per file, so keys never repeat.
-                ds.Add(c, file1.Substring(49, file1.Length - 49))
+                passages.Add(c, passageName.Substring(49, passageName.Length - 49))
             End If
 
         Next
 
         ' Binding a Dictionary makes each item a KeyValuePair; Value is shown and Key becomes
         ' SelectedValue.
-        ComboBox2.DataSource = New BindingSource(ds, Nothing)
+        ComboBox2.DataSource = New BindingSource(passages, Nothing)
         ComboBox2.DisplayMember = "Value"
         ComboBox2.ValueMember = "Key"
-        Dim Ds2 As System.Collections.Generic.Dictionary(Of String, String)
-        Ds2 = New Dictionary(Of String, String)
+        Dim times As System.Collections.Generic.Dictionary(Of String, String)
+        times = New Dictionary(Of String, String)
         ' The integer values are stored as text, so the time list shows "1" to "3" minutes.
-        Ds2.Add("1", 1)
-        Ds2.Add("2", 2)
-        Ds2.Add("3", 3)
-        ComboBox1.DataSource = New BindingSource(Ds2, Nothing)
+        times.Add("1", 1)
+        times.Add("2", 2)
+        times.Add("3", 3)
+        ComboBox1.DataSource = New BindingSource(times, Nothing)
         ComboBox1.DisplayMember = "Value"
         ComboBox1.ValueMember = "Key"
     End Sub
@@ -91,55 +91,55 @@ Public Class HomeDemo
 
     Private Sub ComboBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox4.SelectedIndexChanged
         If (ComboBox4.SelectedItem = "English") Then
-            Dim ds3 As System.Collections.Generic.Dictionary(Of String, String)
-            ds3 = New Dictionary(Of String, String)
-            ds3.Add(1, "Arial")
+            Dim fonts As System.Collections.Generic.Dictionary(Of String, String)
+            fonts = New Dictionary(Of String, String)
+            fonts.Add(1, "Arial")
 
-            ComboBox3.DataSource = New BindingSource(ds3, Nothing)
+            ComboBox3.DataSource = New BindingSource(fonts, Nothing)
             ComboBox3.DisplayMember = "Value"
             ComboBox3.ValueMember = "Key"
-            Dim ds As System.Collections.Generic.Dictionary(Of String, String)
-            ds = New Dictionary(Of String, String)
+            Dim passages As System.Collections.Generic.Dictionary(Of String, String)
+            passages = New Dictionary(Of String, String)
 
             Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-a", "*.rtt")
             Dim c As Integer
             For Each file In foundFiles
-                Dim file1 As String
+                Dim passageName As String
                 c = c + 1
                 If IO.File.Exists(file) Then
-                    file1 = file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Length - 3)
-                    ds.Add(c, file1.Substring(49, file1.Length - 49))
+                    passageName = file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-a", "").Replace(".", " ").Length - 3)
+                    passages.Add(c, passageName.Substring(49, passageName.Length - 49))
                 End If
 
             Next
 
-            ComboBox2.DataSource = New BindingSource(ds, Nothing)
+            ComboBox2.DataSource = New BindingSource(passages, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         ElseIf (ComboBox4.SelectedItem = "Punjabi") Then
-            Dim ds4 As System.Collections.Generic.Dictionary(Of String, String)
-            ds4 = New Dictionary(Of String, String)
-            ds4.Add(1, "Raavi")
-            ds4.Add(2, "Asses")
-            ComboBox3.DataSource = New BindingSource(ds4, Nothing)
+            Dim fonts As System.Collections.Generic.Dictionary(Of String, String)
+            fonts = New Dictionary(Of String, String)
+            fonts.Add(1, "Raavi")
+            fonts.Add(2, "Asses")
+            ComboBox3.DataSource = New BindingSource(fonts, Nothing)
             ComboBox3.DisplayMember = "Value"
             ComboBox3.ValueMember = "Key"
-            Dim ds2 As System.Collections.Generic.Dictionary(Of String, String)
-            ds2 = New Dictionary(Of String, String)
+            Dim passages As System.Collections.Generic.Dictionary(Of String, String)
+            passages = New Dictionary(Of String, String)
 
             Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-b", "*.rtt")
             Dim c As Integer
             For Each file In foundFiles
-                Dim file1 As String
+                Dim passageName As String
                 c = c + 1
                 If IO.File.Exists(file) Then
-                    file1 = file.Replace("/", "").Replace("\", "").Replace("servicedata-b", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-b", "").Replace(".", " ").Length - 3)
-                    ds2.Add(c, file1.Substring(49, file1.Length - 49))
+                    passageName = file.Replace("/", "").Replace("\", "").Replace("servicedata-b", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-b", "").Replace(".", " ").Length - 3)
+                    passages.Add(c, passageName.Substring(49, passageName.Length - 49))
                 End If
 
             Next
 
-            ComboBox2.DataSource = New BindingSource(ds2, Nothing)
+            ComboBox2.DataSource = New BindingSource(passages, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
 
@@ -153,41 +153,41 @@ Public Class HomeDemo
     Private Sub ComboBox3_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectionChangeCommitted
         ' SelectedItem is a KeyValuePair here, and value is resolved by late binding.
         If (ComboBox3.SelectedItem.value = "Raavi") Then
-            Dim ds As System.Collections.Generic.Dictionary(Of String, String)
-            ds = New Dictionary(Of String, String)
+            Dim passages As System.Collections.Generic.Dictionary(Of String, String)
+            passages = New Dictionary(Of String, String)
 
             Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-c", "*.rtt")
             Dim c As Integer
             For Each file In foundFiles
-                Dim file1 As String
+                Dim passageName As String
                 c = c + 1
                 If IO.File.Exists(file) Then
-                    file1 = file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Length - 3)
-                    ds.Add(c, file1.Substring(49, file1.Length - 49))
+                    passageName = file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Length - 3)
+                    passages.Add(c, passageName.Substring(49, passageName.Length - 49))
                 End If
 
             Next
 
-            ComboBox2.DataSource = New BindingSource(ds, Nothing)
+            ComboBox2.DataSource = New BindingSource(passages, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         ElseIf (ComboBox3.SelectedItem.value = "Asses") Then
-            Dim ds2 As System.Collections.Generic.Dictionary(Of String, String)
-            ds2 = New Dictionary(Of String, String)
+            Dim passages As System.Collections.Generic.Dictionary(Of String, String)
+            passages = New Dictionary(Of String, String)
 
             Dim foundFiles As String() = IO.Directory.GetFiles("C:\Program Files\Common Files\Microsystem\servicedata\servicedata-c", "*.rtt")
             Dim c As Integer
             For Each file In foundFiles
-                Dim file1 As String
+                Dim passageName As String
                 c = c + 1
                 If IO.File.Exists(file) Then
-                    file1 = file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Length - 3)
-                    ds2.Add(c, file1.Substring(49, file1.Length - 49))
+                    passageName = file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Substring(0, file.Replace("/", "").Replace("\", "").Replace("servicedata-c", "").Replace(".", " ").Length - 3)
+                    passages.Add(c, passageName.Substring(49, passageName.Length - 49))
                 End If
 
             Next
 
-            ComboBox2.DataSource = New BindingSource(ds2, Nothing)
+            ComboBox2.DataSource = New BindingSource(passages, Nothing)
             ComboBox2.DisplayMember = "Value"
             ComboBox2.ValueMember = "Key"
         End If
