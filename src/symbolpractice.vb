@@ -4,7 +4,7 @@ Public Class symbolpractice
     Private Sub symbolpractice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         LoadEnglishKeyboardLayout()
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub symbolpractice_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Looked up once at load; either field stays Nothing when that language is not installed.
         _punjabiInput = GetInputLanguageByName("punjabi")
         _englishInput = GetInputLanguageByName("english")
